@@ -48,6 +48,7 @@ Partial Public Class Form1
         Next
         '拡張メニューはsmplチャンクのあるファイルを開くまで隠す
         Me.TableLayoutPanel3.Visible = False
+        Me.Link_smpl.Visible = False
     End Sub
 
     ''' <summary>
@@ -58,6 +59,115 @@ Partial Public Class Form1
         For Each p As Panel In Me.PanelList
             p.Visible = p Is shown
         Next
+    End Sub
+
+    ''' <summary>
+    ''' 参照: the chosen file goes into TextBox1.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Me.OpenFileDialog1.ShowDialog() = DialogResult.OK Then Me.TextBox1.Text = Me.OpenFileDialog1.FileName
+    End Sub
+
+    ''' <summary>
+    ''' WAVE操作の開始: the menu handler above shows Panel5, and this opens TextBox1's file.
+    ''' </summary>
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        Me.OpenWave(Me.TextBox1.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Opens and checks a file step by step, each step reporting in its own label. A file that
+    ''' fails a step changes nothing else: the file opened before stays in fstream and ThisExt.
+    ''' </summary>
+    Private Sub OpenWave(ByVal path As String)
+        Me.Label38.Text = "　break"
+        Me.Label40.Text = "　break"
+        If String.IsNullOrEmpty(path) Then
+            Me.Label36.Text = "　WAVEファイルが指定されていません。"
+            Return
+        ElseIf Not IO.File.Exists(path) Then
+            Me.Label36.Text = "　ファイルが見つかりません。"
+            Return
+        End If
+        '他のソフトでも読めるように共有して開く
+        Dim fs As New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.ReadWrite)
+        Me.Label36.Text = "　ファイルを開きました。"
+        Dim ext As WAVE_EXT
+        If Not ReadChunks(fs, ext) Then
+            fs.Close()
+            Me.Label38.Text = "　標準WAVE形式（PCM）のファイルではありません。"
+            Return
+        End If
+        Me.Label38.Text = "　標準WAVE形式（PCM）のファイルです。"
+        If fstream IsNot Nothing Then fstream.Close()
+        fstream = fs
+        OpeFiles = path
+        ThisExt = ext
+        Dim hasSmpl As Boolean = ThisExt.SmplPos > 0
+        Me.Label40.Text = If(hasSmpl, "　smplチャンクがあります。メニューが拡張されました。", "　smplチャンクがありません。下のリンクから付与してください。")
+        Me.TableLayoutPanel3.Visible = hasSmpl
+        Me.Link_smpl.Visible = Not hasSmpl
+    End Sub
+
+    ''' <summary>
+    ''' Walks the RIFF chunks by their sizes into ext, and tells whether the file is a PCM WAVE.
+    ''' </summary>
+    Private Function ReadChunks(ByVal fs As IO.FileStream, ByRef ext As WAVE_EXT) As Boolean
+        Dim ascii As System.Text.Encoding = System.Text.Encoding.ASCII
+        Dim br As New IO.BinaryReader(fs, ascii, True)
+        If ascii.GetString(br.ReadBytes(4)) <> "RIFF" Then Return False
+        br.ReadInt32()
+        If ascii.GetString(br.ReadBytes(4)) <> "WAVE" Then Return False
+        Do While fs.Position + 8 <= fs.Length
+            Dim id As String = ascii.GetString(br.ReadBytes(4))
+            Dim size As Long = br.ReadUInt32()
+            Dim body As Long = fs.Position
+            Select Case id
+                Case "fmt "
+                    ext.FormatTag = br.ReadInt16()
+                    br.ReadInt16() 'チャンネル数
+                    ext.SamplesPerSec = br.ReadInt32()
+                    br.ReadInt32() '1秒あたりのバイト数
+                    ext.BlockAlign = br.ReadInt16()
+                Case "data"
+                    ext.DataSize = size
+                Case "smpl"
+                    '最初のループの開始と終了は、チャンクの先頭から52バイト目
+                    If size >= 60 Then
+                        ext.SmplPos = body - 8
+                        fs.Position = body + 44
+                        ext.LoopStart = br.ReadInt32()
+                        ext.LoopEnd = br.ReadInt32()
+                    End If
+            End Select
+            '奇数サイズのチャンクは1バイト詰める
+            fs.Position = body + size + (size And 1)
+        Loop
+        If ext.FormatTag <> 1 OrElse ext.BlockAlign <= 0 Then Return False
+        ext.DataSamples = CInt(ext.DataSize \ ext.BlockAlign)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' smplチャンクを付与する: appends one forward loop over the whole data, then reads the file again.
+    ''' </summary>
+    Private Sub Link_smpl_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Link_smpl.LinkClicked
+        Dim bw As New IO.BinaryWriter(fstream, System.Text.Encoding.ASCII, True)
+        fstream.Position = fstream.Length
+        If fstream.Length Mod 2 = 1 Then bw.Write(CByte(0))
+        bw.Write(System.Text.Encoding.ASCII.GetBytes("smpl"))
+        bw.Write(60)
+        'メーカー, 製品, サンプル周期(ns), MIDIユニティノート, ピッチ, SMPTE形式, SMPTEオフセット, ループ数, サンプラーデータ,
+        'キューID, 種類(0:順方向), 開始, 終了, 端数, 回数(0:無限)
+        For Each value As Integer In New Integer() {0, 0, 1000000000 \ ThisExt.SamplesPerSec, 60, 0, 0, 0, 1, 0, _
+                                                    0, 0, 0, ThisExt.DataSamples - 1, 0, 0}
+            bw.Write(value)
+        Next
+        'RIFFのサイズ
+        fstream.Position = 4
+        bw.Write(CInt(fstream.Length - 8))
+        bw.Flush()
+        Me.OpenWave(OpeFiles)
     End Sub
 
 End Class
