@@ -49,6 +49,10 @@ Partial Public Class Form1
         '拡張メニューはsmplチャンクのあるファイルを開くまで隠す
         Me.TableLayoutPanel3.Visible = False
         Me.Link_smpl.Visible = False
+        Me.tip.SetToolTip(Me.Button2, "秒数をサンプル数に変換します")
+        Me.tip.SetToolTip(Me.Button4, "秒数をサンプル数に変換します")
+        Me.tip.SetToolTip(Me.Button3, "サンプル数を秒数に変換します")
+        Me.tip.SetToolTip(Me.Button5, "サンプル数を秒数に変換します")
     End Sub
 
     ''' <summary>
@@ -107,6 +111,14 @@ Partial Public Class Form1
         Me.Label40.Text = If(hasSmpl, "　smplチャンクがあります。メニューが拡張されました。", "　smplチャンクがありません。下のリンクから付与してください。")
         Me.TableLayoutPanel3.Visible = hasSmpl
         Me.Link_smpl.Visible = Not hasSmpl
+        If hasSmpl Then
+            'ループ情報の設定に最初のループを出す
+            Me.TextBox2.Text = Me.SamplesToTime(ThisExt.LoopStart)
+            Me.TextBox3.Text = ThisExt.LoopStart
+            Me.TextBox4.Text = Me.SamplesToTime(ThisExt.LoopEnd)
+            Me.TextBox5.Text = ThisExt.LoopEnd
+            Me.TextBox6.Text = ThisExt.DataSamples - 1
+        End If
     End Sub
 
     ''' <summary>
@@ -169,5 +181,67 @@ Partial Public Class Form1
         bw.Flush()
         Me.OpenWave(OpeFiles)
     End Sub
+
+    ''' <summary>
+    ''' →: the seconds beside the button become samples at the file's sample rate.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click, Button4.Click
+        Dim secondsBox As TextBox = If(sender Is Me.Button2, Me.TextBox2, Me.TextBox4)
+        Dim samplesBox As TextBox = If(sender Is Me.Button2, Me.TextBox3, Me.TextBox5)
+        Dim samples As Long = Me.TimeToSamples(secondsBox.Text)
+        If samples >= 0 Then samplesBox.Text = samples
+    End Sub
+
+    ''' <summary>
+    ''' ←: the samples beside the button become seconds.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click, Button5.Click
+        Dim secondsBox As TextBox = If(sender Is Me.Button3, Me.TextBox2, Me.TextBox4)
+        Dim samplesBox As TextBox = If(sender Is Me.Button3, Me.TextBox3, Me.TextBox5)
+        Dim samples As Integer = Me.ParseSamples(samplesBox.Text)
+        If samples >= 0 Then secondsBox.Text = Me.SamplesToTime(samples)
+    End Sub
+
+    ''' <summary>
+    ''' かきこみを行う: the two sample values go into the first loop of the open file's smpl chunk.
+    ''' </summary>
+    Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Dim loopStart As Integer = Me.ParseSamples(Me.TextBox3.Text)
+        If loopStart < 0 Then Return
+        Dim loopEnd As Integer = Me.ParseSamples(Me.TextBox5.Text)
+        If loopEnd < 0 Then Return
+        Dim bw As New IO.BinaryWriter(fstream, System.Text.Encoding.ASCII, True)
+        fstream.Position = ThisExt.SmplPos + 52
+        bw.Write(loopStart)
+        bw.Write(loopEnd)
+        bw.Flush()
+    End Sub
+
+    '分:秒.ミリ秒（時の桁は無い）
+    Private Function SamplesToTime(ByVal samples As Long) As String
+        Dim ms As Long = CLng(samples * 1000.0 / ThisExt.SamplesPerSec)
+        Return String.Format("{0}:{1:00}.{2:000}", ms \ 60000, (ms \ 1000) Mod 60, ms Mod 1000)
+    End Function
+
+    '分:秒.ミリ秒（分は省略可）をサンプル数に。読めなければ知らせて -1
+    Private Function TimeToSamples(ByVal time As String) As Long
+        Dim parts() As String = time.Trim().Split(":"c)
+        Dim minutes As Integer, seconds As Double
+        Dim invariant As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
+        If parts.Length > 2 OrElse Not Double.TryParse(parts(parts.Length - 1), Globalization.NumberStyles.AllowDecimalPoint, invariant, seconds) _
+            OrElse (parts.Length = 2 AndAlso Not Integer.TryParse(parts(0), Globalization.NumberStyles.None, invariant, minutes)) Then
+            MsgBox("秒数は 分:秒.ミリ秒 の形で入力してください。（例：70:00.000）", MsgBoxStyle.Exclamation)
+            Return -1
+        End If
+        Return CLng((minutes * 60 + seconds) * ThisExt.SamplesPerSec)
+    End Function
+
+    'サンプル数（0以上の整数）を読む。読めなければ知らせて -1
+    Private Function ParseSamples(ByVal text As String) As Integer
+        Dim samples As Integer
+        If Integer.TryParse(text.Trim(), Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, samples) Then Return samples
+        MsgBox("サンプル数は整数で入力してください。", MsgBoxStyle.Exclamation)
+        Return -1
+    End Function
 
 End Class

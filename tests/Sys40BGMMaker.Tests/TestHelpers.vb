@@ -52,4 +52,23 @@ Public Module TestHelpers
         Return -1
     End Function
 
+    'actionが出すメッセージボックスを閉じ、出たかどうかを返す
+    Public Function ClosesMessageBox(ByVal action As Action) As Boolean
+        Dim closed As Boolean = False
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each box As Form In Application.OpenForms
+                                       If TypeOf box IsNot Form1 Then
+                                           box.Close()
+                                           closed = True
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return closed
+    End Function
+
 End Module
