@@ -53,6 +53,7 @@ Partial Public Class Form1
         Me.tip.SetToolTip(Me.Button4, "秒数をサンプル数に変換します")
         Me.tip.SetToolTip(Me.Button3, "サンプル数を秒数に変換します")
         Me.tip.SetToolTip(Me.Button5, "サンプル数を秒数に変換します")
+        Me.tip.SetToolTip(Me.LinkLabel11, My.Settings.SEPath)
     End Sub
 
     ''' <summary>
@@ -243,5 +244,78 @@ Partial Public Class Form1
         MsgBox("サンプル数は整数で入力してください。", MsgBoxStyle.Exclamation)
         Return -1
     End Function
+
+    ''' <summary>
+    ''' SoundEngineの起動: hands the open file to SoundEngine, asking where it is first when the link isn't set.
+    ''' </summary>
+    Private Sub LinkLabel11_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
+        If Not IO.File.Exists(My.Settings.SEPath) AndAlso Not Me.AskSEPath() Then Return
+        Process.Start(My.Settings.SEPath, """" & OpeFiles & """")
+    End Sub
+
+    ''' <summary>
+    ''' リンク修正
+    ''' </summary>
+    Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Me.AskSEPath()
+    End Sub
+
+    'SoundEngine.exeの場所を聞いて設定に残す
+    Private Function AskSEPath() As Boolean
+        If Me.OpenFileDialog2.ShowDialog() <> DialogResult.OK Then Return False
+        My.Settings.SEPath = Me.OpenFileDialog2.FileName
+        Me.tip.SetToolTip(Me.LinkLabel11, My.Settings.SEPath)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' WavLinkerフォルダ内にWAVEを出力: the open file goes into WavLinker's BGM folder as test.wav,
+    ''' the name that sys40\!設置方法.txt has the user list in BGM.HED.
+    ''' </summary>
+    Private Sub LinkLabel12_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
+        Dim bgm As String = Me.Sys40Path("WavLinker", "BGM")
+        If Not Me.Found(IO.Directory.Exists(bgm), "WavLinkerのBGMフォルダ") Then Return
+        'fstreamが開いたままなので、fstreamから書き出す
+        fstream.Position = 0
+        Using copy As IO.FileStream = IO.File.Create(IO.Path.Combine(bgm, "test.wav"))
+            fstream.CopyTo(copy)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' WavLinkerを実行: as when BGM.HED is dropped onto WavLinker.
+    ''' </summary>
+    Private Sub LinkLabel14_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
+        Dim exe As String = Me.Sys40Path("WavLinker", "WavLinker.exe")
+        If Not Me.Found(IO.File.Exists(exe), "WavLinker.exe") Then Return
+        Process.Start(exe, """" & Me.Sys40Path("WavLinker", "BGM.HED") & """")
+    End Sub
+
+    ''' <summary>
+    ''' System4.0を実行: starts it in the sys40 folder.
+    ''' </summary>
+    Private Sub LinkLabel15_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
+        Dim exe As String = Me.Sys40Path("System40.exe")
+        If Not Me.Found(IO.File.Exists(exe), "System40.exe") Then Return
+        Process.Start(New ProcessStartInfo(exe) With {.WorkingDirectory = Me.Sys40Path()})
+    End Sub
+
+    'プログラムの隣のsys40フォルダの中のパス
+    Private Function Sys40Path(ByVal ParamArray parts() As String) As String
+        Return IO.Path.Combine(Application.StartupPath, "sys40", IO.Path.Combine(parts))
+    End Function
+
+    'テストに要るものが無ければ知らせる
+    Private Function Found(ByVal there As Boolean, ByVal name As String) As Boolean
+        If Not there Then MsgBox(name & "が見つかりません。sys40フォルダの!設置方法.txtを参照してください。", MsgBoxStyle.Exclamation)
+        Return there
+    End Function
+
+    ''' <summary>
+    ''' SoundEngine's site. VBMP3.DLL is copied into SoundEngine's folder (Label32), so its link opens the same site.
+    ''' </summary>
+    Private Sub Link_OpenSE_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Link_OpenSE.LinkClicked, LinkLabel8.LinkClicked, LinkLabel6.LinkClicked
+        Process.Start("http://soundengine.jp/")
+    End Sub
 
 End Class
