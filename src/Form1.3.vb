@@ -234,7 +234,7 @@ Partial Public Class Form1
             MsgBox("秒数は 分:秒.ミリ秒 の形で入力してください。（例：70:00.000）", MsgBoxStyle.Exclamation)
             Return -1
         End If
-        Return CLng((minutes * 60 + seconds) * ThisExt.SamplesPerSec)
+        Return CLng((minutes * 60.0 + seconds) * ThisExt.SamplesPerSec)
     End Function
 
     'サンプル数（0以上の整数）を読む。読めなければ知らせて -1
