@@ -200,7 +200,7 @@ Partial Class Form1
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.DefaultExt = "wav"
-        Me.OpenFileDialog1.Filter = "WAVEファイル(*.wav)|*.wav|すべて(*.*)|*.*"""
+        Me.OpenFileDialog1.Filter = "WAVEファイル(*.wav)|*.wav|すべて(*.*)|*.*"
         Me.OpenFileDialog1.RestoreDirectory = True
         Me.OpenFileDialog1.Title = "処理するWAVEファイルを選択してください。"
         '
